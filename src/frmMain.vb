@@ -4,7 +4,7 @@ Public Class frmMain
     Dim NomFinal As String = ""
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
        
-        Dim Dossiers As String = "C:\Windows\Performance\WinSAT\DataStore"
+        Dim Dossiers As String = If(Environment.GetEnvironmentVariable("WINSAT_DATASTORE"), "C:\Windows\Performance\WinSAT\DataStore")
         ' This must run before the check below, because it fills NomFinal with the newest Formal
         ' file.
         Dir(Dossiers)
@@ -73,7 +73,7 @@ Public Class frmMain
         Dim TheUpper As Integer = t.GetUpperBound(0)
         For i = 0 To TheUpper Step 1
             
-            Tab = t(i).Split("\"c)
+            Tab = t(i).Split(IO.Path.DirectorySeparatorChar)
             Tab2 = Tab(Tab.Length - 1).Split("."c)
             If Tab2(Tab2.Length - 1) = "xml" Then
                 ' Dot parts are expected as "yyyy-mm-dd hh", "mm", "ss", "fff Formal...", and so
