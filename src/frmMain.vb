@@ -7,7 +7,7 @@ Public Class frmMain
         Dim Dossiers As String = If(Environment.GetEnvironmentVariable("WINSAT_DATASTORE"), "C:\Windows\Performance\WinSAT\DataStore")
         ' This must run before the check below, because it fills NomFinal with the newest Formal
         ' file.
-        Dir(Dossiers)
+        If IO.Directory.Exists(Dossiers) Then Dir(Dossiers)
         cbDD.Value = 7.9D
         cbGame.Value = 7.9D
         cbGlobal.Value = 7.9D
@@ -40,6 +40,8 @@ Public Class frmMain
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim MyXmlNodeValue As Xml.XmlNode = myXmlDocument.SelectSingleNode("WinSAT/WinSPR")
+        ' Nothing is loaded when the Open dialog was cancelled.
+        If MyXmlNodeValue Is Nothing Then Exit Sub
         Dim NewXMLNodeValue As String = ""
         Dim Test123 As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "/test.xml"
        
@@ -78,8 +80,8 @@ Public Class frmMain
             If Tab2(Tab2.Length - 1) = "xml" Then
                 ' Dot parts are expected as "yyyy-mm-dd hh", "mm", "ss", "fff Formal...", and so
                 ' on, ending in "xml". Only part 3 with exactly four characters before "Formal"
-                ' matches.
-                If Tab2(3).Substring(4, Tab2(3).Length - 4) = "Formal" Then
+                ' matches; names with fewer parts or a shorter part 3 are skipped.
+                If Tab2.Length > 3 AndAlso Tab2(3).Length > 4 AndAlso Tab2(3).Substring(4, Tab2(3).Length - 4) = "Formal" Then
                     ' The first three dot parts are rejoined with ":" into "yyyy-mm-dd hh:mm:ss"
                     ' for CDate. Milliseconds are dropped, so on a tie within the same second the
                     ' first file listed is kept.

@@ -10,6 +10,8 @@ Public Class FrmMainTests
         Dim older As String = Write(dataStore, "2013-05-12 14.22.45.123 Formal.Assessment (Initial).WinSAT.xml")
         Dim newer As String = Write(dataStore, "2014-01-02 09.10.11.000 Formal.Assessment (Recent).WinSAT.xml")
         Dim notFormal As String = Write(dataStore, "2015-03-04 05.06.07.000 Cpu.Assessment (Recent).WinSAT.xml")
+        Write(dataStore, "notes.xml")
+        Write(dataStore, "scores.2014.01.02.xml")
         Dim culture As CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("fr-FR")
         Try
@@ -52,6 +54,13 @@ Public Class FrmMainTests
 
         Assert.Equal("3.3", Spr(picked).SelectSingleNode("SystemScore").InnerText)
         Assert.Equal(Assessment, File.ReadAllText(notFormal))
+
+        ' A missing DataStore folder offers the dialog too; after Cancel, Apply has nothing to write.
+        dialogSeen = False
+        main = ShowMain(Path.Combine(dataStore, "missing"), Nothing)
+        Assert.True(dialogSeen)
+        CType(main.Controls.Find("Button1", False)(0), Button).PerformClick()
+        main.Close()
     End Sub
 
     ' Shows frmMain on dataStore. An Open dialog that appears meanwhile gets fileToPick and Open,
