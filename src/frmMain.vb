@@ -27,8 +27,7 @@ Public Class frmMain
             ofdFichier.DereferenceLinks = True
             ofdFichier.ReadOnlyChecked = False
             ofdFichier.ShowReadOnly = False
-            Dim rt As DialogResult = ofdFichier.ShowDialog
-            If rt <> Windows.Forms.DialogResult.Cancel Then
+            If ofdFichier.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
                 NomFinal = ofdFichier.FileName
                 myXmlDocument.Load(NomFinal)
             End If
@@ -43,7 +42,6 @@ Public Class frmMain
         ' Nothing is loaded when the Open dialog was cancelled.
         If MyXmlNodeValue Is Nothing Then Exit Sub
         Dim NewXMLNodeValue As String = ""
-        Dim Test123 As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "/test.xml"
        
         ' Decimal.ToString follows the current culture, so 7,9 becomes 7.9 in the file.
         NewXMLNodeValue = "<SystemScore>" + cbGlobal.Value.ToString.Replace(",", ".") + "</SystemScore>"
@@ -68,12 +66,10 @@ Public Class frmMain
         Dim Tab2 As String()
         Dim Dt As Date = CDate("2000-01-01 00:00:00")
         Dim Temp As Date
-        Dim Texte As String = ""
         Dim t As String()
         t = IO.Directory.GetFiles(sDirectory)
         Dim i As Integer
-        Dim TheUpper As Integer = t.GetUpperBound(0)
-        For i = 0 To TheUpper Step 1
+        For i = 0 To t.GetUpperBound(0)
             
             Tab = t(i).Split(IO.Path.DirectorySeparatorChar)
             Tab2 = Tab(Tab.Length - 1).Split("."c)
@@ -92,7 +88,6 @@ Public Class frmMain
                     End If
                 End If
             End If
-            Texte += t(i) + vbCrLf
         Next
     End Sub
 
