@@ -38,26 +38,26 @@ Public Class frmMain
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim MyXmlNodeValue As Xml.XmlNode = myXmlDocument.SelectSingleNode("WinSAT/WinSPR")
+        Dim WinSPRNode As Xml.XmlNode = myXmlDocument.SelectSingleNode("WinSAT/WinSPR")
         ' Nothing is loaded when the Open dialog was cancelled.
-        If MyXmlNodeValue Is Nothing Then Exit Sub
-        Dim NewXMLNodeValue As String = ""
+        If WinSPRNode Is Nothing Then Exit Sub
+        Dim NewWinSPRXml As String = ""
        
         ' Decimal.ToString follows the current culture, so 7,9 becomes 7.9 in the file.
-        NewXMLNodeValue = "<SystemScore>" + cbGlobal.Value.ToString.Replace(",", ".") + "</SystemScore>"
-        NewXMLNodeValue += "<MemoryScore>" + cbRam.Value.ToString.Replace(",", ".") + "</MemoryScore>"
-        NewXMLNodeValue += "<CpuScore>" + cbProcesseur.Value.ToString.Replace(",", ".") + "</CpuScore>"
-        NewXMLNodeValue += "<CPUSubAggScore>" + cbProcesseur.Value.ToString.Replace(",", ".") + "</CPUSubAggScore>"
-        NewXMLNodeValue += "<VideoEncodeScore>" + cbGrap.Value.ToString.Replace(",", ".") + "</VideoEncodeScore>"
-        NewXMLNodeValue += "<GraphicsScore>" + cbGrap.Value.ToString.Replace(",", ".") + "</GraphicsScore>"
-        NewXMLNodeValue += "<Dx9SubScore>" + cbGrap.Value.ToString.Replace(",", ".") + "</Dx9SubScore>"
-        NewXMLNodeValue += "<Dx10SubScore>" + cbGrap.Value.ToString.Replace(",", ".") + "</Dx10SubScore>"
-        NewXMLNodeValue += "<GamingScore>" + cbGame.Value.ToString.Replace(",", ".") + "</GamingScore>"
-        NewXMLNodeValue += "<StdDefPlaybackScore>TRUE</StdDefPlaybackScore>"
-        NewXMLNodeValue += "<HighDefPlaybackScore>TRUE</HighDefPlaybackScore>"
-        NewXMLNodeValue += "<DiskScore>" + cbDD.Value.ToString.Replace(",", ".") + "</DiskScore>"
+        NewWinSPRXml = "<SystemScore>" + cbGlobal.Value.ToString.Replace(",", ".") + "</SystemScore>"
+        NewWinSPRXml += "<MemoryScore>" + cbRam.Value.ToString.Replace(",", ".") + "</MemoryScore>"
+        NewWinSPRXml += "<CpuScore>" + cbProcesseur.Value.ToString.Replace(",", ".") + "</CpuScore>"
+        NewWinSPRXml += "<CPUSubAggScore>" + cbProcesseur.Value.ToString.Replace(",", ".") + "</CPUSubAggScore>"
+        NewWinSPRXml += "<VideoEncodeScore>" + cbGrap.Value.ToString.Replace(",", ".") + "</VideoEncodeScore>"
+        NewWinSPRXml += "<GraphicsScore>" + cbGrap.Value.ToString.Replace(",", ".") + "</GraphicsScore>"
+        NewWinSPRXml += "<Dx9SubScore>" + cbGrap.Value.ToString.Replace(",", ".") + "</Dx9SubScore>"
+        NewWinSPRXml += "<Dx10SubScore>" + cbGrap.Value.ToString.Replace(",", ".") + "</Dx10SubScore>"
+        NewWinSPRXml += "<GamingScore>" + cbGame.Value.ToString.Replace(",", ".") + "</GamingScore>"
+        NewWinSPRXml += "<StdDefPlaybackScore>TRUE</StdDefPlaybackScore>"
+        NewWinSPRXml += "<HighDefPlaybackScore>TRUE</HighDefPlaybackScore>"
+        NewWinSPRXml += "<DiskScore>" + cbDD.Value.ToString.Replace(",", ".") + "</DiskScore>"
         ' This replaces every child of WinSPR, so any element not listed above is removed.
-        MyXmlNodeValue.InnerXml = NewXMLNodeValue
+        WinSPRNode.InnerXml = NewWinSPRXml
         ' The loaded file is overwritten in place.
         myXmlDocument.Save(NomFinal)
     End Sub
@@ -65,13 +65,13 @@ Public Class frmMain
         Dim Tab As String()
         Dim Tab2 As String()
         Dim Dt As Date = CDate("2000-01-01 00:00:00")
-        Dim Temp As Date
-        Dim t As String()
-        t = IO.Directory.GetFiles(sDirectory)
+        Dim DateFichier As Date
+        Dim Fichiers As String()
+        Fichiers = IO.Directory.GetFiles(sDirectory)
         Dim i As Integer
-        For i = 0 To t.GetUpperBound(0)
+        For i = 0 To Fichiers.GetUpperBound(0)
             
-            Tab = t(i).Split(IO.Path.DirectorySeparatorChar)
+            Tab = Fichiers(i).Split(IO.Path.DirectorySeparatorChar)
             Tab2 = Tab(Tab.Length - 1).Split("."c)
             If Tab2(Tab2.Length - 1) = "xml" Then
                 ' Dot parts are expected as "yyyy-mm-dd hh", "mm", "ss", "fff Formal...", and so
@@ -81,10 +81,10 @@ Public Class frmMain
                     ' The first three dot parts are rejoined with ":" into "yyyy-mm-dd hh:mm:ss"
                     ' for CDate. Milliseconds are dropped, so on a tie within the same second the
                     ' first file listed is kept.
-                    Temp = CDate(Tab2(0) + ":" + Tab2(1) + ":" + Tab2(2))
-                    If Date.Compare(Temp, Dt) > 0 Then
-                        NomFinal = t(i)
-                        Dt = Temp
+                    DateFichier = CDate(Tab2(0) + ":" + Tab2(1) + ":" + Tab2(2))
+                    If Date.Compare(DateFichier, Dt) > 0 Then
+                        NomFinal = Fichiers(i)
+                        Dt = DateFichier
                     End If
                 End If
             End If
